@@ -1,9 +1,17 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class FormTests
     Private Shared Function ShownForm(ByVal voice As Boolean) As iReader.frmiReader
         Dim f As New iReader.frmiReader()
         f.Show()
         f.chk_Voice.Checked = voice
         Return f
+    End Function
+
+    Private Shared Function KeyIsRefused(ByVal f As iReader.frmiReader, ByVal key As Char) As Boolean
+        Dim args As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtNum, {args})
+        Return args.Handled
     End Function
 
     <Fact>
@@ -18,10 +26,7 @@ Public Class FormTests
     Public Sub EnterInTheFieldReadsLikeTheButton()
         Dim f = ShownForm(False)
         f.txtNum.Text = "2000011"
-        Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim args As New KeyPressEventArgs(ChrW(13))
-        onKeyPress.Invoke(f.txtNum, {args})
-        Assert.True(args.Handled)
+        Assert.True(KeyIsRefused(f, ChrW(13)))
         Assert.Equal("فقط  مليونان و أحدعشر دينار و صفر درهم لاغير", f.lblNum.Text)
     End Sub
 
@@ -37,11 +42,8 @@ Public Class FormTests
     Public Sub KeyPressLetsThroughOnlyDigitsOneDotAndBackspace()
         Dim f = ShownForm(False)
         f.txtNum.Text = "12.5"
-        Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each c In {"7"c, ChrW(8), "."c, "a"c}
-            Dim args As New KeyPressEventArgs(c)
-            onKeyPress.Invoke(f.txtNum, {args})
-            Assert.Equal(c = "."c Or c = "a"c, args.Handled)
+            Assert.Equal(c = "."c Or c = "a"c, KeyIsRefused(f, c))
         Next
     End Sub
 
