@@ -1,7 +1,7 @@
 Public Class frmiReader
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        ' Empty input is treated as zero because CDbl throws on an empty string.
-        If txtNum.Text = "" Then txtNum.Text = "0"
+        ' Empty or non-numeric input, such as a lone dot, is read as zero because CDbl throws on it.
+        If Not IsNumeric(txtNum.Text) Then txtNum.Text = "0"
         ' The limit matches the 12.3 digit mask used in NumToTxt.
         If CDbl(txtNum.Text) > 999999999999.999 Then
             MsgBox("لا يمكنني قراءة هذا العدد", vbMsgBoxRight + vbInformation, "!خطأ")
@@ -12,9 +12,11 @@ Public Class frmiReader
     Private Sub iRead()
         Dim k() As String
         Dim i As Integer
-        If txtNum.Text = "" Then txtNum.Text = 0
+        If Not IsNumeric(txtNum.Text) Then txtNum.Text = 0
         lblNum.Text = NumToTxt(CDbl(txtNum.Text))
-        If chk_Voice.Checked = False Then Exit Sub
+        ' An empty box here means that NumToTxt met a number above the limit and its own iRead
+        ' has already read zero aloud.
+        If chk_Voice.Checked = False Or txtNum.Text = "" Then Exit Sub
         If CDbl(txtNum.Text) = 0 Then txtNum.Text = ""
         Application.DoEvents()
         k = lblNum.Text.Split(" ")
@@ -54,7 +56,7 @@ Public Class frmiReader
         If TheNo > 999999999999.999 Then
             MsgBox("الحد الأقصى 12 خانة", vbMsgBoxRight + vbInformation, "!خطأ")
             txtNum.Text = "0"
-            RetunedValue = 0
+            RetunedValue = NumToTxt(0)
             TheNo = 0
             iRead()
         Else
@@ -330,8 +332,8 @@ Retuer:
         ' dot, or when it is a dot and the text already has one.
         If Not e.KeyChar = ChrW(8) And "0123456789.".IndexOf(e.KeyChar) = -1 Or CStr(e.KeyChar) = "." And txtNum.Text.ToCharArray.Count(Function(c) CStr(c) = ".") > 0 Then e.Handled = True
         ' Enter calls iRead directly, so only the range check inside NumToTxt applies on this
-        ' path.
-        If e.KeyChar = Chr(13) Then iRead()
+        ' path. While a reading plays, btnRead is disabled and Enter is ignored as well.
+        If e.KeyChar = Chr(13) And btnRead.Enabled Then iRead()
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmAbout.Show()

@@ -33,6 +33,9 @@ Public Class FormTests
     <Fact>
     Public Sub EmptyFieldReadsAsZero()
         Dim f = ShownForm(False)
+        f.txtNum.Text = "."
+        f.btnRead.PerformClick()
+        Assert.Equal("صفردينار", f.lblNum.Text)
         f.txtNum.Text = ""
         f.btnRead.PerformClick()
         Assert.Equal("صفردينار", f.lblNum.Text)
@@ -72,6 +75,15 @@ Public Class FormTests
         f.txtNum.Text = "25"
         f.btnRead.PerformClick()
         Assert.Equal("فقط خمسة و عشرون دينار و صفر درهم لاغير", f.lblNum.Text)
+        Assert.True(f.btnRead.Enabled)
+        ' Above the limit, Enter shows a message (closed here by the timer) and reads zero aloud.
+        Dim closer As New Timer With {.Interval = 500}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Except({f}).ToList().ForEach(Sub(m) m.Close())
+        closer.Start()
+        f.txtNum.Text = "1234567890123"
+        KeyIsRefused(f, ChrW(13))
+        closer.Stop()
+        Assert.Equal("", f.txtNum.Text)
         Assert.True(f.btnRead.Enabled)
     End Sub
 End Class
