@@ -14,6 +14,15 @@ Public Class FormTests
         Return args.Handled
     End Function
 
+    ' Closes the message boxes that the form shows while the returned timer runs. Closing a main
+    ' form would end the whole process.
+    Private Shared Function MessageCloser() As Timer
+        Dim closer As New Timer With {.Interval = 500}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(m) TypeOf m IsNot iReader.frmiReader).ToList().ForEach(Sub(m) m.Close())
+        closer.Start()
+        Return closer
+    End Function
+
     <Fact>
     Public Sub ReadButtonWritesTheAmountInWords()
         Dim f = ShownForm(False)
@@ -51,11 +60,16 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub CopyWithNoWordsDoesNothing()
+    Public Sub CopyPutsTheWordsOnTheClipboard()
         Dim f = ShownForm(False)
+        f.lblNum.Text = "فقط أحدعشر دينار"
+        Dim closer = MessageCloser()
+        f.Button3.PerformClick()
+        closer.Stop()
+        Assert.Equal("فقط أحدعشر دينار", Clipboard.GetText())
         f.lblNum.Text = ""
         f.Button3.PerformClick()
-        Assert.Equal("", f.lblNum.Text)
+        Assert.Equal("فقط أحدعشر دينار", Clipboard.GetText())
     End Sub
 
     <Fact>
@@ -76,10 +90,8 @@ Public Class FormTests
         f.btnRead.PerformClick()
         Assert.Equal("فقط خمسة و عشرون دينار و صفر درهم لاغير", f.lblNum.Text)
         Assert.True(f.btnRead.Enabled)
-        ' Above the limit, Enter shows a message (closed here by the timer) and reads zero aloud.
-        Dim closer As New Timer With {.Interval = 500}
-        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Except({f}).ToList().ForEach(Sub(m) m.Close())
-        closer.Start()
+        ' Above the limit, Enter shows a message and reads zero aloud.
+        Dim closer = MessageCloser()
         f.txtNum.Text = "1234567890123"
         KeyIsRefused(f, ChrW(13))
         closer.Stop()
