@@ -1,5 +1,5 @@
 Public Class frmiReader
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
+    Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
         ' Empty or non-numeric input, such as a lone dot, is read as zero because CDbl throws on it.
         If Not IsNumeric(txtNum.Text) Then txtNum.Text = "0"
         ' The limit matches the 12.3 digit mask used in NumToTxt.
@@ -335,7 +335,7 @@ Retuer:
         ' path. While a reading plays, btnRead is disabled and Enter is ignored as well.
         If e.KeyChar = Chr(13) And btnRead.Enabled Then iRead()
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmAbout.Show()
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
