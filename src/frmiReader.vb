@@ -10,7 +10,7 @@ Public Class frmiReader
         iRead()
     End Sub
     Private Sub iRead()
-        Dim k() As String
+        Dim Words() As String
         Dim i As Integer
         If Not IsNumeric(txtNum.Text) Then txtNum.Text = 0
         lblNum.Text = NumToTxt(CDbl(txtNum.Text))
@@ -19,18 +19,18 @@ Public Class frmiReader
         If chk_Voice.Checked = False Or txtNum.Text = "" Then Exit Sub
         If CDbl(txtNum.Text) = 0 Then txtNum.Text = ""
         Application.DoEvents()
-        k = lblNum.Text.Split(" ")
+        Words = lblNum.Text.Split(" ")
         Application.DoEvents()
         ' The button stays disabled during playback because DoEvents lets further clicks be
         ' processed while clips are playing.
         btnRead.Enabled = False
-        For i = 0 To UBound(k)
+        For i = 0 To UBound(Words)
             ' Empty entries come from the double spaces that the joining words leave in the text.
-            If k(i) = "" Or k(i) = "0" Then Continue For
+            If Words(i) = "" Or Words(i) = "0" Then Continue For
             ' Each word of the output is used as a resource name. Every word NumToTxt can produce
             ' needs a sound resource with exactly that name. WaitToComplete blocks until the clip
             ' ends, so the words play in order.
-            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(k(i)), AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(Words(i)), AudioPlayMode.WaitToComplete)
             Application.DoEvents()
         Next
         btnRead.Enabled = True
@@ -39,18 +39,18 @@ Public Class frmiReader
         Dim U(9) As String, T(9) As String, D(9) As String
         Dim Thout, Million, Milliar As String, Ones As String, a, i As String, Fr As String
         Dim Z As Integer
-        Dim Riyal As String = ""
-        Dim RiyalO As String = ""
-        Dim zz As String = ""
-        Dim cc As String = ""
-        Dim ff As String = ""
-        Dim bb As String = ""
+        Dim ClosingWord As String = ""
+        Dim Dinar As String = ""
+        Dim HundredsWord As String = ""
+        Dim OnesWord As String = ""
+        Dim TensWord As String = ""
+        Dim ElevenWord As String = ""
         Dim And_ As String = ""
-        Dim aa As String = ""
-        Dim Billion As String = ""
-        Dim RetunAdd As String = ""
+        Dim Dirham As String = ""
+        Dim GroupDigits As String = ""
+        Dim LeadingPhrase As String = ""
         Dim Hundret As String = ""
-        Dim b As String = ""
+        Dim TwelveWord As String = ""
         Dim RetunedValue As String = ""
 
         If TheNo > 999999999999.999 Then
@@ -64,13 +64,13 @@ Public Class frmiReader
             ' phrase.
             If TheNo < 0 Then
                 TheNo = TheNo * -1
-                RetunAdd = "يتبقى لكم "
+                LeadingPhrase = "يتبقى لكم "
             Else
-                RetunAdd = "فقط "
+                LeadingPhrase = "فقط "
             End If
-            Riyal = " لاغير"
-            RiyalO = "دينار"
-            aa = " درهم"
+            ClosingWord = " لاغير"
+            Dinar = "دينار"
+            Dirham = " درهم"
             ' Zero returns fixed text with no leading phrase and no closing word.
             If TheNo = 0 Then
                 RetunedValue = "صفردينار" : GoTo Retuer
@@ -97,66 +97,66 @@ Public Class frmiReader
             Fr = "" & Strings.Right(a, 3)
             For Z = 0 To 15 Step 3
                 If Z < 12 Then
-                    Billion = Mid(a, Z + 1, 3)
+                    GroupDigits = Mid(a, Z + 1, 3)
                 Else
-                    Billion = "0" & Mid(a, Z + 2, 3)
+                    GroupDigits = "0" & Mid(a, Z + 2, 3)
                 End If
 
-                If CDbl(Mid(Billion, 1, 3)) > 0 Then
-                    i = Mid(Billion, 1, 1) : zz = U(i)
-                    i = Mid(Billion, 3, 1) : cc = D(i)
-                    i = Mid(Billion, 2, 1) : ff = T(i)
-                    If CDbl(Mid(Billion, 2, 2)) = 11 Then bb = "أحدعشر"
-                    If CDbl(Mid(Billion, 2, 2)) = 12 Then b = "اثناعشر"
-                    If CDbl(Mid(Billion, 2, 2)) = 10 Then ff = "عشرة"
-                    If CDbl(Mid(Billion, 1, 1)) > 0 And CDbl(Mid(Billion, 2, 2)) > 0 Then zz = zz & And_
-                    If CDbl(Mid(Billion, 3, 1)) > 0 And CDbl(Mid(Billion, 2, 1)) > 1 Then cc = cc & And_
+                If CDbl(Mid(GroupDigits, 1, 3)) > 0 Then
+                    i = Mid(GroupDigits, 1, 1) : HundredsWord = U(i)
+                    i = Mid(GroupDigits, 3, 1) : OnesWord = D(i)
+                    i = Mid(GroupDigits, 2, 1) : TensWord = T(i)
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 11 Then ElevenWord = "أحدعشر"
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 12 Then TwelveWord = "اثناعشر"
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 10 Then TensWord = "عشرة"
+                    If CDbl(Mid(GroupDigits, 1, 1)) > 0 And CDbl(Mid(GroupDigits, 2, 2)) > 0 Then HundredsWord = HundredsWord & And_
+                    If CDbl(Mid(GroupDigits, 3, 1)) > 0 And CDbl(Mid(GroupDigits, 2, 1)) > 1 Then OnesWord = OnesWord & And_
                     ' Arabic order puts hundreds first, then ones before tens. For 125 this gives
                     ' U(1) & " و " & D(5) & " و " & T(2).
-                    Hundret = zz & cc & ff
+                    Hundret = HundredsWord & OnesWord & TensWord
 
                     ' Eleven and twelve have their own words and replace the ones-plus-tens form.
                     ' The hundreds part is kept only when it is nonzero.
-                    If CDbl(Mid(Billion, 3, 1)) = 1 And CDbl(Mid(Billion, 2, 1)) = 1 Then
-                        Hundret = zz & bb
-                        If CDbl(Mid(Billion, 1, 1)) = 0 Then Hundret = bb
+                    If CDbl(Mid(GroupDigits, 3, 1)) = 1 And CDbl(Mid(GroupDigits, 2, 1)) = 1 Then
+                        Hundret = HundredsWord & ElevenWord
+                        If CDbl(Mid(GroupDigits, 1, 1)) = 0 Then Hundret = ElevenWord
                     End If
 
-                    If CDbl(Mid(Billion, 3, 1)) = 2 And CDbl(Mid(Billion, 2, 1)) = 1 Then
-                        Hundret = zz & b
-                        If CDbl(Mid(Billion, 1, 1)) = 0 Then Hundret = b
+                    If CDbl(Mid(GroupDigits, 3, 1)) = 2 And CDbl(Mid(GroupDigits, 2, 1)) = 1 Then
+                        Hundret = HundredsWord & TwelveWord
+                        If CDbl(Mid(GroupDigits, 1, 1)) = 0 Then Hundret = TwelveWord
                     End If
 
                     ' For a group value of 1 or 2, only the singular or dual scale word is used,
                     ' with no number word. For 3 to 10 the plural follows the number, and above 10
                     ' the singular follows it.
                     If Z = 0 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Milliar = Hundret & " مليار"
                         Else
                             Milliar = Hundret & " مليارات"
-                            If CDbl(Mid(Billion, 1, 3)) = 1 Then Milliar = " مليار"
-                            If CDbl(Mid(Billion, 1, 3)) = 2 Then Milliar = " ملياران"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 1 Then Milliar = " مليار"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 2 Then Milliar = " ملياران"
                         End If
                     End If
 
                     If Z = 3 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Million = Hundret & " مليون"
                         Else
                             Million = Hundret & " ملايين"
-                            If CDbl(Mid(Billion, 1, 3)) = 1 Then Million = " مليون"
-                            If CDbl(Mid(Billion, 1, 3)) = 2 Then Million = " مليونان"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 1 Then Million = " مليون"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 2 Then Million = " مليونان"
                         End If
                     End If
 
                     If Z = 6 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Thout = Hundret & " ألف"
                         Else
                             Thout = Hundret & " آلاف"
-                            If CDbl(Mid(Billion, 3, 1)) = 1 Then Thout = " ألف"
-                            If CDbl(Mid(Billion, 3, 1)) = 2 Then Thout = " ألفان"
+                            If CDbl(Mid(GroupDigits, 3, 1)) = 1 Then Thout = " ألف"
+                            If CDbl(Mid(GroupDigits, 3, 1)) = 2 Then Thout = " ألفان"
                         End If
                     End If
 
@@ -172,12 +172,12 @@ Public Class frmiReader
                 If Milliar <> "" Or Million <> "" Or Thout <> "" Or Ones <> "" Then
                     ' The whole part and the dinar word come first, then " و " and the dirhams,
                     ' then the closing word.
-                    RetunedValue = RetunAdd & Milliar & Million & Thout & Ones & " " & RiyalO & And_ & FracToTxt(CDbl(Fr)) & aa & Riyal
+                    RetunedValue = LeadingPhrase & Milliar & Million & Thout & Ones & " " & Dinar & And_ & FracToTxt(CDbl(Fr)) & Dirham & ClosingWord
                 Else
-                    RetunedValue = RetunAdd & FracToTxt(CDbl(Fr)) & aa & Riyal
+                    RetunedValue = LeadingPhrase & FracToTxt(CDbl(Fr)) & Dirham & ClosingWord
                 End If
             Else
-                RetunedValue = RetunAdd & Milliar & Million & Thout & Ones & RiyalO & Riyal
+                RetunedValue = LeadingPhrase & Milliar & Million & Thout & Ones & Dinar & ClosingWord
             End If
         End If
 Retuer:
@@ -191,18 +191,18 @@ Retuer:
         Dim U(9) As String, T(9) As String, D(9) As String
         Dim Thout, Million, Milliar As String, Ones As String, a, i As String, Fr As String
         Dim Z As Integer
-        Dim Riyal As String = ""
-        Dim RiyalO As String = ""
-        Dim zz As String = ""
-        Dim cc As String = ""
-        Dim ff As String = ""
-        Dim bb As String = ""
+        Dim ClosingWord As String = ""
+        Dim Dinar As String = ""
+        Dim HundredsWord As String = ""
+        Dim OnesWord As String = ""
+        Dim TensWord As String = ""
+        Dim ElevenWord As String = ""
         Dim And_ As String = ""
-        Dim aa As String = ""
-        Dim Billion As String = ""
-        Dim RetunAdd As String = ""
+        Dim Dirham As String = ""
+        Dim GroupDigits As String = ""
+        Dim LeadingPhrase As String = ""
         Dim Hundret As String = ""
-        Dim b As String = ""
+        Dim TwelveWord As String = ""
         Dim RetunedValue As String = ""
         If TheNo > 999999999999.999 Then
             MsgBox("الحد الأقصى 12 خانة", vbMsgBoxRight + vbInformation, "!خطأ")
@@ -230,59 +230,59 @@ Retuer:
             Fr = "" & Strings.Right(a, 3)
             For Z = 0 To 15 Step 3
                 If Z < 12 Then
-                    Billion = Mid(a, Z + 1, 3)
+                    GroupDigits = Mid(a, Z + 1, 3)
                 Else
-                    Billion = "0" & Mid(a, Z + 2, 3)
+                    GroupDigits = "0" & Mid(a, Z + 2, 3)
                 End If
 
-                If CDbl(Mid(Billion, 1, 3)) > 0 Then
-                    i = Mid(Billion, 1, 1) : zz = U(i)
-                    i = Mid(Billion, 3, 1) : cc = D(i)
-                    i = Mid(Billion, 2, 1) : ff = T(i)
-                    If CDbl(Mid(Billion, 2, 2)) = 11 Then bb = "أحدعشر"
-                    If CDbl(Mid(Billion, 2, 2)) = 12 Then b = "اثناعشر"
-                    If CDbl(Mid(Billion, 2, 2)) = 10 Then ff = "عشرة"
-                    If CDbl(Mid(Billion, 1, 1)) > 0 And CDbl(Mid(Billion, 2, 2)) > 0 Then zz = zz & And_
-                    If CDbl(Mid(Billion, 3, 1)) > 0 And CDbl(Mid(Billion, 2, 1)) > 1 Then cc = cc & And_
-                    Hundret = zz & cc & ff
+                If CDbl(Mid(GroupDigits, 1, 3)) > 0 Then
+                    i = Mid(GroupDigits, 1, 1) : HundredsWord = U(i)
+                    i = Mid(GroupDigits, 3, 1) : OnesWord = D(i)
+                    i = Mid(GroupDigits, 2, 1) : TensWord = T(i)
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 11 Then ElevenWord = "أحدعشر"
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 12 Then TwelveWord = "اثناعشر"
+                    If CDbl(Mid(GroupDigits, 2, 2)) = 10 Then TensWord = "عشرة"
+                    If CDbl(Mid(GroupDigits, 1, 1)) > 0 And CDbl(Mid(GroupDigits, 2, 2)) > 0 Then HundredsWord = HundredsWord & And_
+                    If CDbl(Mid(GroupDigits, 3, 1)) > 0 And CDbl(Mid(GroupDigits, 2, 1)) > 1 Then OnesWord = OnesWord & And_
+                    Hundret = HundredsWord & OnesWord & TensWord
 
-                    If CDbl(Mid(Billion, 3, 1)) = 1 And CDbl(Mid(Billion, 2, 1)) = 1 Then
-                        Hundret = zz & bb
-                        If CDbl(Mid(Billion, 1, 1)) = 0 Then Hundret = bb
+                    If CDbl(Mid(GroupDigits, 3, 1)) = 1 And CDbl(Mid(GroupDigits, 2, 1)) = 1 Then
+                        Hundret = HundredsWord & ElevenWord
+                        If CDbl(Mid(GroupDigits, 1, 1)) = 0 Then Hundret = ElevenWord
                     End If
 
-                    If CDbl(Mid(Billion, 3, 1)) = 2 And CDbl(Mid(Billion, 2, 1)) = 1 Then
-                        Hundret = zz & b
-                        If CDbl(Mid(Billion, 1, 1)) = 0 Then Hundret = b
+                    If CDbl(Mid(GroupDigits, 3, 1)) = 2 And CDbl(Mid(GroupDigits, 2, 1)) = 1 Then
+                        Hundret = HundredsWord & TwelveWord
+                        If CDbl(Mid(GroupDigits, 1, 1)) = 0 Then Hundret = TwelveWord
                     End If
 
                     If Z = 0 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Milliar = Hundret & " مليار"
                         Else
                             Milliar = Hundret & " مليارات"
-                            If CDbl(Mid(Billion, 1, 3)) = 2 Then Milliar = " مليار"
-                            If CDbl(Mid(Billion, 1, 3)) = 2 Then Milliar = " ملياران"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 2 Then Milliar = " مليار"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 2 Then Milliar = " ملياران"
                         End If
                     End If
 
                     If Z = 3 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Million = Hundret & " مليون"
                         Else
                             Million = Hundret & " ملايين"
-                            If CDbl(Mid(Billion, 1, 3)) = 1 Then Million = " مليون"
-                            If CDbl(Mid(Billion, 1, 3)) = 2 Then Million = " مليونان"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 1 Then Million = " مليون"
+                            If CDbl(Mid(GroupDigits, 1, 3)) = 2 Then Million = " مليونان"
                         End If
                     End If
 
                     If Z = 6 And Hundret <> "" Then
-                        If CDbl(Mid(Billion, 1, 3)) > 10 Then
+                        If CDbl(Mid(GroupDigits, 1, 3)) > 10 Then
                             Thout = Hundret & " ألف"
                         Else
                             Thout = Hundret & " آلاف"
-                            If CDbl(Mid(Billion, 3, 1)) = 1 Then Thout = " ألف"
-                            If CDbl(Mid(Billion, 3, 1)) = 2 Then Thout = " ألفان"
+                            If CDbl(Mid(GroupDigits, 3, 1)) = 1 Then Thout = " ألف"
+                            If CDbl(Mid(GroupDigits, 3, 1)) = 2 Then Thout = " ألفان"
                         End If
                     End If
 
@@ -294,12 +294,12 @@ Retuer:
             If Thout <> "" AndAlso Ones <> "" Then Thout = Thout & And_
             If Fr <> "" Then
                 If Milliar <> "" Or Million <> "" Or Thout <> "" Or Ones <> "" Then
-                    RetunedValue = RetunAdd & Milliar & Million & Thout & Ones & " " & RiyalO
+                    RetunedValue = LeadingPhrase & Milliar & Million & Thout & Ones & " " & Dinar
                 Else
-                    RetunedValue = RetunAdd
+                    RetunedValue = LeadingPhrase
                 End If
             Else
-                RetunedValue = RetunAdd & Milliar & Million & Thout & Ones & RiyalO & Riyal
+                RetunedValue = LeadingPhrase & Milliar & Million & Thout & Ones & Dinar & ClosingWord
             End If
         End If
 Retuer:
