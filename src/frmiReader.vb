@@ -94,7 +94,7 @@ Public Class frmiReader
             a = Format(TheNo, "000000000000.000")
             ' Fr is always the three decimals read as whole dirhams, so 1234.5 gives "500", read
             ' as 500 dirhams.
-            Fr = "" & Strings.Right(a, 3)
+            Fr = Strings.Right(a, 3)
             For Z = 0 To 15 Step 3
                 If Z < 12 Then
                     GroupDigits = Mid(a, Z + 1, 3)
@@ -227,7 +227,7 @@ Retuer:
             D(8) = "ثمانية" : D(9) = "تسعة"
 
             a = Format(TheNo, "000000000000.000")
-            Fr = "" & Strings.Right(a, 3)
+            Fr = Strings.Right(a, 3)
             For Z = 0 To 15 Step 3
                 If Z < 12 Then
                     GroupDigits = Mid(a, Z + 1, 3)
@@ -330,10 +330,10 @@ Retuer:
     Private Sub txtNum_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNum.KeyPress
         ' And binds tighter than Or. A key is rejected when it is neither backspace, a digit nor a
         ' dot, or when it is a dot and the text already has one.
-        If Not e.KeyChar = ChrW(8) And "0123456789.".IndexOf(e.KeyChar) = -1 Or CStr(e.KeyChar) = "." And txtNum.Text.ToCharArray.Count(Function(c) CStr(c) = ".") > 0 Then e.Handled = True
+        If Not e.KeyChar = ControlChars.Back And "0123456789.".IndexOf(e.KeyChar) = -1 Or e.KeyChar = "."c And txtNum.Text.Count(Function(c) c = "."c) > 0 Then e.Handled = True
         ' Enter calls iRead directly, so only the range check inside NumToTxt applies on this
         ' path. While a reading plays, btnRead is disabled and Enter is ignored as well.
-        If e.KeyChar = Chr(13) And btnRead.Enabled Then iRead()
+        If e.KeyChar = ControlChars.Cr And btnRead.Enabled Then iRead()
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmAbout.Show()

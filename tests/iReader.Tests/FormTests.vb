@@ -35,7 +35,7 @@ Public Class FormTests
     Public Sub EnterInTheFieldReadsLikeTheButton()
         Dim f = ShownForm(False)
         f.txtNum.Text = "2000011"
-        Assert.True(KeyIsRefused(f, ChrW(13)))
+        Assert.True(KeyIsRefused(f, ControlChars.Cr))
         Assert.Equal("فقط  مليونان و أحدعشر دينار و صفر درهم لاغير", f.lblNum.Text)
     End Sub
 
@@ -54,7 +54,7 @@ Public Class FormTests
     Public Sub KeyPressLetsThroughOnlyDigitsOneDotAndBackspace()
         Dim f = ShownForm(False)
         f.txtNum.Text = "12.5"
-        For Each c In {"7"c, ChrW(8), "."c, "a"c}
+        For Each c In {"7"c, ControlChars.Back, "."c, "a"c}
             Assert.Equal(c = "."c Or c = "a"c, KeyIsRefused(f, c))
         Next
     End Sub
@@ -93,7 +93,7 @@ Public Class FormTests
         ' Above the limit, Enter shows a message and reads zero aloud.
         Dim closer = MessageCloser()
         f.txtNum.Text = "1234567890123"
-        KeyIsRefused(f, ChrW(13))
+        KeyIsRefused(f, ControlChars.Cr)
         closer.Stop()
         Assert.Equal("", f.txtNum.Text)
         Assert.True(f.btnRead.Enabled)
